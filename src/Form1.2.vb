@@ -1,0 +1,6 @@
+Imports VB = Microsoft.VisualBasic
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+
+End Class
