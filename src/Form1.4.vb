@@ -186,13 +186,13 @@ Partial Public Class Form1
             ' These bitmaps load from strPath with no Try. A missing or damaged file raises an
             ' exception out of Form1_Load.
             Case 1
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "\Graphics\Center_Logo-Tens.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "/Graphics/Center_Logo-Tens.bmp")
             Case 2
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "\Graphics\Center_Logo-Jacks.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "/Graphics/Center_Logo-Jacks.bmp")
             Case 3
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "\Graphics\Center_Logo-Queens.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "/Graphics/Center_Logo-Queens.bmp")
             Case 4
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "\Graphics\Center_Logo-Kings.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath + "/Graphics/Center_Logo-Kings.bmp")
         End Select
 
         '...Check for Reminding User that Free Games are over

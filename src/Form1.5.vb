@@ -372,7 +372,7 @@ Partial Public Class Form1
 
         RefreshScreen()
 
-        OpenFileDialog1.InitialDirectory = strPath & "\Backgrounds\"
+        OpenFileDialog1.InitialDirectory = strPath & "/Backgrounds/"
         OpenFileDialog1.Title = "Select Background File (.gif or .jpg)"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "GIF (*.gif)|*.gif|JPEG (*.jpg)|*.jpg"
@@ -434,7 +434,7 @@ Partial Public Class Form1
 
         RefreshScreen()
 
-        OpenFileDialog1.InitialDirectory = strPath & "\Card Backs\"
+        OpenFileDialog1.InitialDirectory = strPath & "/Card Backs/"
         OpenFileDialog1.Title = "Select Card Back File (.bmp)"
         OpenFileDialog1.FileName = ""
         OpenFileDialog1.Filter = "Bitmaps (*.bmp)|*.bmp"

@@ -237,7 +237,7 @@ Partial Public Class Form1
 
         ' The help file path is built from the executable's folder, not from the current
         ' directory.
-        System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "\Help\Quick Action Help.chm")
+        System.Diagnostics.Process.Start(System.Windows.Forms.Application.StartupPath & "/Help/Quick Action Help.chm")
 
     End Sub
 

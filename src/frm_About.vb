@@ -16,7 +16,7 @@ Partial Public Class frm_About
         If RegisteredVersion = bTrue Then
             ' File number 1 is fixed, so it must not already be open when this runs. FileClose
             ' frees it again.
-            FileOpen(1, strPath & "\Data\registration.dat", OpenMode.Input)
+            FileOpen(1, strPath & "/Data/registration.dat", OpenMode.Input)
             ' Fields are read in order: name first, then key ID.
             Input(1, RegisteredName)
             Input(1, RegisteredKeyID)

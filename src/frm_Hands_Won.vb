@@ -23,13 +23,13 @@ Public Class frm_Hands_Won
             Case 1
                 ' Image.FromFile throws if the bitmap is missing and keeps the file locked while
                 ' the image is shown.
-                pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Tens.bmp")
+                pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Tens.bmp")
             Case 2
-                pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Jacks.bmp")
+                pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Jacks.bmp")
             Case 3
-                pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Queens.bmp")
+                pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Queens.bmp")
             Case 4
-                pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Kings.bmp")
+                pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Kings.bmp")
         End Select
 
         If Won_RF = 0 Then lbl_Won_RF.Text = "0"

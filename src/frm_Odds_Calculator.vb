@@ -62,16 +62,16 @@ Public Class frm_Odds_Calculator
 		Select Case GameType
 			Case 1
 				lbl_GameType.Text = "Game: Tens"
-				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "\Graphics\Payouts_Tens.bmp")
+				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "/Graphics/Payouts_Tens.bmp")
 			Case 2
 				lbl_GameType.Text = "Game: Jacks"
-				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "\Graphics\Payouts_Jacks.bmp")
+				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "/Graphics/Payouts_Jacks.bmp")
 			Case 3
 				lbl_GameType.Text = "Game: Queens"
-				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "\Graphics\Payouts_Queens.bmp")
+				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "/Graphics/Payouts_Queens.bmp")
 			Case 4
 				lbl_GameType.Text = "Game: Kings"
-				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "\Graphics\Payouts_Kings.bmp")
+				pic_GameType.Image = System.Drawing.Image.FromFile(strPath & "/Graphics/Payouts_Kings.bmp")
 		End Select
 
 		If Won_RF >= 1 Then

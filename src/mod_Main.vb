@@ -125,7 +125,7 @@ Module mod_Main
         strPath = CurDir()
         ' Fields are read by position, so this order must match the Write order in EndGame
         ' exactly. The Data folder is found from the current directory, not the program's folder.
-        FileOpen(1, strPath + "\Data\info.dat", OpenMode.Input)
+        FileOpen(1, strPath + "/Data/info.dat", OpenMode.Input)
         Input(1, BackNum)
         Input(1, Background)
         Input(1, Sound)
@@ -146,11 +146,11 @@ Module mod_Main
         FreeGames = FreeGames - 1900
         TotalGames = (FreeGames * 20) + GameNum
 
-        FileOpen(2, strPath + "\Data\browser.dat", OpenMode.Input)
+        FileOpen(2, strPath + "/Data/browser.dat", OpenMode.Input)
         Input(2, BrowserPath)
         FileClose(2)
 
-        FileOpen(3, strPath + "\Data\custom.dat", OpenMode.Input)
+        FileOpen(3, strPath + "/Data/custom.dat", OpenMode.Input)
         Input(3, CustomBackground)
         Input(3, strCustomBackground)
         Input(3, CustomCardBack)
@@ -226,7 +226,7 @@ Module mod_Main
                 FreeGames = FreeGames + 1900
             End If
 
-            FileOpen(1, strPath + "\Data\info.dat", OpenMode.Output)
+            FileOpen(1, strPath + "/Data/info.dat", OpenMode.Output)
             Write(1, BackNum)
             Write(1, Background)
             Write(1, Sound)
@@ -242,11 +242,11 @@ Module mod_Main
             Write(1, GameType)
             FileClose(1)
 
-            FileOpen(2, strPath + "\Data\browser.dat", OpenMode.Output)
+            FileOpen(2, strPath + "/Data/browser.dat", OpenMode.Output)
             Write(2, BrowserPath)
             FileClose(2)
 
-            FileOpen(3, strPath + "\Data\custom.dat", OpenMode.Output)
+            FileOpen(3, strPath + "/Data/custom.dat", OpenMode.Output)
             Write(3, CustomBackground)
             ' An empty string is written when no custom graphic is chosen, so the file always
             ' holds four fields for Main to read.

@@ -64,7 +64,7 @@ Partial Module mod_VP_Routines
 		' AutoSize is set before the image is assigned, so the picture box takes the size of the
 		' 800×600 gif.
 		MainForm.pic_Slot_Machine.SizeMode = PictureBoxSizeMode.AutoSize
-		MainForm.pic_Slot_Machine.Image = Image.FromFile(strPath & "\Graphics\slot-machine-800x600.gif")
+		MainForm.pic_Slot_Machine.Image = Image.FromFile(strPath & "/Graphics/slot-machine-800x600.gif")
 		MainForm.pic_Slot_Machine.Location = New Point(83, 5)
 
 		MainForm.pic_PH_Pulsar.Visible = False
@@ -158,13 +158,13 @@ Partial Module mod_VP_Routines
 		' makes Image.FromFile throw.
 		Select Case GameType
 			Case 1
-				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Tens.bmp")
+				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Tens.bmp")
 			Case 2
-				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Jacks.bmp")
+				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Jacks.bmp")
 			Case 3
-				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Queens.bmp")
+				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Queens.bmp")
 			Case 4
-				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Kings.bmp")
+				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Kings.bmp")
 		End Select
 
 		MainForm.lbl_AmountBet.Location = New Point(143, 229)

@@ -60,13 +60,13 @@ Partial Module mod_VP_Routines
         ' strPath.
         Select Case GameType
             Case 1
-                MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Tens.bmp")
+                MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Tens.bmp")
             Case 2
-                MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Jacks.bmp")
+                MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Jacks.bmp")
             Case 3
-                MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Queens.bmp")
+                MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Queens.bmp")
             Case 4
-                MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Kings.bmp")
+                MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Kings.bmp")
         End Select
         MainForm.pic_GameType.Location = New Point(13, 361)
         MainForm.pic_GameType.Visible = True
@@ -88,7 +88,7 @@ Partial Module mod_VP_Routines
         ' AutoSize makes the picture box take the size of the gif, which sets the frame that the
         ' pay table and cards are placed over.
         MainForm.pic_Slot_Machine.SizeMode = PictureBoxSizeMode.AutoSize
-        MainForm.pic_Slot_Machine.Image = System.Drawing.Image.FromFile(strPath & "\Graphics\slot-machine-1024x768.gif")
+        MainForm.pic_Slot_Machine.Image = System.Drawing.Image.FromFile(strPath & "/Graphics/slot-machine-1024x768.gif")
         MainForm.pic_Slot_Machine.Location = New Point(195, 92)
         MainForm.pic_PH_Pulsar.Visible = False
 
@@ -181,13 +181,13 @@ Partial Module mod_VP_Routines
         MainForm.pic_Center_GameType.Location = New Point(437, 296)
         Select Case GameType
             Case 1
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Tens.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Tens.bmp")
             Case 2
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Jacks.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Jacks.bmp")
             Case 3
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Queens.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Queens.bmp")
             Case 4
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Kings.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Kings.bmp")
         End Select
 
         MainForm.lbl_AmountBet.Location = New Point(255, 316)

@@ -250,7 +250,7 @@ Partial Module mod_VP_Routines
     Public Sub ResetScoresToZero()
         ' Output mode creates or empties the file, but the Data folder must already exist. File
         ' number 1 must not be open anywhere else when this runs.
-        FileOpen(1, strPath & "\Data\topscore.dat", OpenMode.Output)
+        FileOpen(1, strPath & "/Data/topscore.dat", OpenMode.Output)
 
         ' Ten entries of a zero score and an empty name. Any reader must take them back in this
         ' same number, string order.

@@ -14,13 +14,13 @@ Partial Module mod_VP_Routines
             ' if the file under strPath is missing.
             Select Case GameType
                 Case 1
-                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Tens.bmp")
+                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Tens.bmp")
                 Case 2
-                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Jacks.bmp")
+                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Jacks.bmp")
                 Case 3
-                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Queens.bmp")
+                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Queens.bmp")
                 Case 4
-                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "\Graphics\Payouts_Kings.bmp")
+                    MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Kings.bmp")
             End Select
         End If
         Select Case GameType
@@ -35,13 +35,13 @@ Partial Module mod_VP_Routines
         End Select
         Select Case GameType
             Case 1
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Tens.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Tens.bmp")
             Case 2
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Jacks.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Jacks.bmp")
             Case 3
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Queens.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Queens.bmp")
             Case 4
-                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "\Graphics\Center_Logo-Kings.bmp")
+                MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Kings.bmp")
         End Select
     End Sub
 
