@@ -1,0 +1,4 @@
+Public Class frm_Backs
+    Inherits System.Windows.Forms.Form
+
+End Class

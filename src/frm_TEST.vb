@@ -1,0 +1,4 @@
+Public Class frm_TEST
+    Inherits System.Windows.Forms.Form
+
+End Class
