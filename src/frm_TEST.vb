@@ -1,4 +1,6 @@
-Public Class frm_TEST
-    Inherits System.Windows.Forms.Form
+''' <summary>
+''' A plain form with nothing on it.
+''' </summary>
+Partial Public Class frm_TEST
 
 End Class
