@@ -1,3 +1,4 @@
+Imports System.Linq
 ''' <summary>
 ''' This test program run as a child process, so that Play > Exit, which ends its process, can be
 ''' played: it starts the game's own Main in its working folder and plays the steps it is given.
@@ -22,12 +23,12 @@ Module Child
 
     ''' <summary>Runs this program in the folder with the argument; returns what it printed.</summary>
     Public Function RunIn(folder As String, argument As String) As String
-        Dim start As New ProcessStartInfo("mono", """" & GetType(Child).Assembly.Location & """ " & argument) With {
+        Dim start As New ProcessStartInfo("mono", """" & Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "VideoPoker.Tests.exe") & """ " & argument) With {
             .WorkingDirectory = folder, .UseShellExecute = False, .RedirectStandardOutput = True}
         Using child = Process.Start(start)
             Dim output = child.StandardOutput.ReadToEnd()
             Assert.True(child.WaitForExit(60000))
-            Return output.Trim()
+            Return output.Trim().Split(ControlChars.Lf).Last()
         End Using
     End Function
 End Module

@@ -25,6 +25,7 @@ Public Module Game
     Private ReadOnly Work As New BlockingCollection(Of Action)
     Private UiThread As Thread
     Private Started As Action
+    Private NoticeExpected, NoticeDone As Boolean
     Private WithEvents Closer As System.Windows.Forms.Timer
 
     ''' <summary>Runs the test's steps on the program's thread, the program started first.</summary>
@@ -87,6 +88,9 @@ Public Module Game
     ''' </summary>
     Public Sub Play(steps As Action)
         Started = steps
+        ' These run after the form's own Load and notice handlers, which were joined first.
+        AddHandler MainForm.Load, Sub() NoticeExpected = MainForm.Timer_PopUpNotice.Enabled
+        AddHandler MainForm.Timer_PopUpNotice.Tick, Sub() NoticeDone = True
         Closer = New System.Windows.Forms.Timer With {.Interval = 40}
         Closer.Start()
         mod_Main.Main()
@@ -119,7 +123,7 @@ Public Module Game
                 action(shown)
             End If
         Next
-        If Started IsNot Nothing AndAlso MainForm.Visible AndAlso Not MainForm.Timer_PopUpNotice.Enabled AndAlso
+        If Started IsNot Nothing AndAlso MainForm.Visible AndAlso (NoticeDone OrElse Not NoticeExpected) AndAlso
            Not Application.OpenForms.Cast(Of Form)().Any(Function(f) f IsNot MainForm AndAlso f.Visible) Then
             Dim steps = Started
             Started = Nothing
