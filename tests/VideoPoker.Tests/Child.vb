@@ -14,7 +14,7 @@ Module Child
                           End Sub)
             Case "show"
                 Game.Play(Sub()
-                              Console.WriteLine(String.Join("|", GameType, Display, MainForm.lbl_JB.Text.Trim(),
+                              Console.WriteLine(String.Join("|", GameType, MainForm.Width & "x" & MainForm.Height, MainForm.lbl_JB.Text.Trim(),
                                                             MainForm.lbl_TotalGames.Text, String.Join(",", Game.Captions)))
                               Environment.Exit(0)
                           End Sub)

@@ -11,8 +11,6 @@ Imports System.Threading
 ''' </summary>
 Public Module Game
     Public Folder As String
-    ''' <summary>Captions of the notices shown at the start.</summary>
-    Public StartNotices As New List(Of String)
     ''' <summary>Captions of the message boxes the program showed since the last Run began.</summary>
     Public Captions As New List(Of String)
     ''' <summary>The button pressed on each message box.</summary>
@@ -100,10 +98,7 @@ Public Module Game
         Folder = CopyOfShippedFolders()
         ChDir(Folder)
         ' The tests use the loaded window and the state Main read, after Main has returned.
-        Play(Sub()
-                 StartNotices.AddRange(Captions)
-                 MainForm.Close()
-             End Sub)
+        Play(Sub() MainForm.Close())
     End Sub
 
     Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
