@@ -108,7 +108,7 @@ Partial Class frm_About
         Me.lbl_HiQS.Location = New System.Drawing.Point(119, 127)
         Me.lbl_HiQS.Name = "lbl_HiQS"
         Me.lbl_HiQS.Size = New System.Drawing.Size(162, 16)
-        Me.lbl_HiQS.Text = "Quality Software"
+        Me.lbl_HiQS.Text = "Hi-Quality Software"
         Me.lbl_HiQS.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
         'pic_HiQS
