@@ -174,6 +174,7 @@ Public Class GameTests
         Game.Run(Sub()
                      Fresh()
                      MainForm.mnu_Play_Bankroll_100.PerformClick()
+                     Recap_TotalHandsPlayed = 99
                      Deal()
                      Dim held = MainForm.pic_Card_1.Image
                      Press(MainForm.pic_Hold_1)
@@ -193,7 +194,32 @@ Public Class GameTests
                      Assert.Equal("1", MainForm.lbl_Won_4K.Text)
                      Assert.Equal("$24", MainForm.lbl_GS_NetWinnings.Text)
                      Assert.True(HandOver)
-                     Assert.Empty(Game.Captions)
+                     ' The 100th hand with net winnings meets the Top 10 requirements.
+                     Assert.Equal({"Congratulations"}, Game.Captions)
+                 End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub TheLastFreeHandEndsTheTrialAndDealingStops()
+        Game.Run(Sub()
+                     Fresh()
+                     MainForm.mnu_Play_Bankroll_100.PerformClick()
+                     Dim kept = {FreeGames, GameNum, TotalGames}
+                     FreeGames = 0 : GameNum = 1 : TotalGames = 1
+                     Try
+                         Deal()
+                         Assert.Equal("0", MainForm.lbl_TotalGames.Text)
+                         MainForm.DrawCardsOption()
+                         Settle()
+                         Assert.Equal({"Free Trial Period Has Expired"}, Game.Captions.Distinct())
+                         Dim left = Bankroll
+                         Deal()
+                         Assert.False(Dealt)
+                         Assert.Equal(left, Bankroll)
+                     Finally
+                         FreeOver = False
+                         FreeGames = kept(0) : GameNum = kept(1) : TotalGames = kept(2)
+                     End Try
                  End Sub)
     End Sub
 
