@@ -326,3 +326,21 @@ Public Class GameTests
                  End Sub)
     End Sub
 End Class
+
+Public Class ContextMenuTests
+    <Fact>
+    Public Sub RightClickMenuOffersStatsAndHandsWonOnlyAt800x600()
+        Game.Run(Sub()
+                     Dim f = MainForm
+                     Dim popup = Sub() GetType(ContextMenu).GetMethod("OnPopup", Reflection.BindingFlags.NonPublic Or
+                                     Reflection.BindingFlags.Instance).Invoke(f.ContextMenu, {EventArgs.Empty})
+                     Assert.Same(f.ContextMenu1, f.ContextMenu)
+                     Display = 2
+                     popup()
+                     Assert.False(f.cMNU_GameStats.Visible Or f.cMNU_HandsWon.Visible)
+                     Display = 1
+                     popup()
+                     Assert.True(f.cMNU_GameStats.Visible And f.cMNU_HandsWon.Visible And f.cMNU_Register.Visible)
+                 End Sub)
+    End Sub
+End Class
