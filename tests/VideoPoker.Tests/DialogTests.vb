@@ -180,8 +180,6 @@ Public Class DialogTests
                      For Each card In {MainForm.pic_Card_1, MainForm.pic_Card_2, MainForm.pic_Card_3, MainForm.pic_Card_4, MainForm.pic_Card_5}
                          Assert.Same(CardForm.pic_Back_3.Image, card.Image)
                      Next
-                     ' Back 1, as shipped, for the tests that read the start's layout.
-                     choose(1)
                  End Sub)
     End Sub
 
