@@ -3,13 +3,11 @@ Imports System.Linq
 Public Class DialogTests
     ''' <summary>A fresh machine that has played one hand: 5 coins of $1, won with two pairs ($10).</summary>
     Private Shared Sub PlayOneWinningHand()
-        Reset_and_Restart()
+        Fresh()
         GameType = 2 : CreditValue = 1 : CreditsBet = 5 : Amount_of_Bet()
         ' What the deal counts (Update_Free_Games, DealCardsOption), then the drawn cards judged.
         Recap_TotalHandsPlayed = 1 : Recap_TotalAmountBet = 5
-        V1 = 3 : S1 = 1 : V2 = 3 : S2 = 2 : V3 = 9 : S3 = 1 : V4 = 9 : S4 = 2 : V5 = 13 : S5 = 3
-        CheckHands()
-        Game.Pump(Function() Not MainForm.Timer_Final.Enabled)
+        Judge("3s 3d 9s 9d Kc")
     End Sub
 
     ''' <summary>Scores > View Top 10, read back as "score name" rows, empty rows left out.</summary>
