@@ -379,6 +379,7 @@ Partial Public Class Form1
 
 
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
+            Dim OldBackground As System.Drawing.Image = Me.BackgroundImage
             Try
                 ' Image.FromFile throws on unreadable or non-image files. It keeps the file open
                 ' for as long as the image is alive.
@@ -400,6 +401,9 @@ Partial Public Class Form1
                 ' values, so a failed pick never records a path.
                 Exit Sub
             End Try
+            ' A custom picture before this one held its file open; a standard one is still
+            ' BackgroundForm's own.
+            If CustomBackground Then OldBackground.Dispose()
             RefreshScreen()
             ' The custom flag and path are recorded only after the image has loaded.
             CustomBackground = True

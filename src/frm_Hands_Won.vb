@@ -18,7 +18,8 @@ Public Class frm_Hands_Won
     Private Sub frm_Hands_Won_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ' GameType picks the payout bitmap from 1 to 4; any other value leaves the picture box
-        ' empty.
+        ' empty. The form loads on each opening, so the last opening's bitmap is let go first.
+        If pic_GameType.Image IsNot Nothing Then pic_GameType.Image.Dispose() : pic_GameType.Image = Nothing
         Select Case GameType
             Case 1
                 ' Image.FromFile throws if the bitmap is missing and keeps the file locked while

@@ -58,7 +58,9 @@ Public Class frm_Odds_Calculator
 		End If
 
 		' A GameType outside 1 to 4 leaves the label and picture as designed; FromFile throws
-		' if the bitmap is missing.
+		' if the bitmap is missing. The form loads on each opening, so the last opening's bitmap
+		' is let go first.
+		If pic_GameType.Image IsNot Nothing Then pic_GameType.Image.Dispose() : pic_GameType.Image = Nothing
 		Select Case GameType
 			Case 1
 				lbl_GameType.Text = "Game: Tens"

@@ -64,6 +64,7 @@ Partial Module mod_VP_Routines
 		' AutoSize is set before the image is assigned, so the picture box takes the size of the
 		' 800×600 gif.
 		MainForm.pic_Slot_Machine.SizeMode = PictureBoxSizeMode.AutoSize
+		If MainForm.pic_Slot_Machine.Image IsNot Nothing Then MainForm.pic_Slot_Machine.Image.Dispose()
 		MainForm.pic_Slot_Machine.Image = Image.FromFile(strPath & "/Graphics/slot-machine-800x600.gif")
 		MainForm.pic_Slot_Machine.Location = New Point(83, 5)
 

@@ -55,9 +55,11 @@ Partial Module mod_VP_Routines
         MainForm.lbl_Won_JB.Location = New Point(151, 361)
         MainForm.lbl_Won_JB.Text = Won_JB
         MainForm.lbl_Won_JB.Visible = True
-        ' Only GameType values 1 to 4 load an image; any other value leaves the previous image in
-        ' place. Image.FromFile throws FileNotFoundException if the bitmap is missing under
-        ' strPath.
+        ' Only GameType values 1 to 4 load an image; any other value leaves the picture empty.
+        ' Image.FromFile throws FileNotFoundException if the bitmap is missing under strPath. The
+        ' image of an earlier layout is let go first.
+        If MainForm.pic_GameType.Image IsNot Nothing Then MainForm.pic_GameType.Image.Dispose()
+        MainForm.pic_GameType.Image = Nothing
         Select Case GameType
             Case 1
                 MainForm.pic_GameType.Image = Image.FromFile(strPath & "/Graphics/Payouts_Tens.bmp")
@@ -88,6 +90,7 @@ Partial Module mod_VP_Routines
         ' AutoSize makes the picture box take the size of the gif, which sets the frame that the
         ' pay table and cards are placed over.
         MainForm.pic_Slot_Machine.SizeMode = PictureBoxSizeMode.AutoSize
+        If MainForm.pic_Slot_Machine.Image IsNot Nothing Then MainForm.pic_Slot_Machine.Image.Dispose()
         MainForm.pic_Slot_Machine.Image = System.Drawing.Image.FromFile(strPath & "/Graphics/slot-machine-1024x768.gif")
         MainForm.pic_Slot_Machine.Location = New Point(195, 92)
         MainForm.pic_PH_Pulsar.Visible = False
