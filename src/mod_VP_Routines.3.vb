@@ -155,8 +155,10 @@ Partial Module mod_VP_Routines
 		MainForm.lbl_JB_5.Location = New Point(597, 190)
 
 		MainForm.pic_Center_GameType.Location = New Point(325, 209)
-		' As above, a GameType outside 1–4 keeps the previous centre image. A missing bitmap file
-		' makes Image.FromFile throw.
+		' The centre image of an earlier layout is let go first, so a GameType outside 1–4 leaves it
+		' empty. A missing bitmap file makes Image.FromFile throw.
+		If MainForm.pic_Center_GameType.Image IsNot Nothing Then MainForm.pic_Center_GameType.Image.Dispose()
+		MainForm.pic_Center_GameType.Image = Nothing
 		Select Case GameType
 			Case 1
 				MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Tens.bmp")

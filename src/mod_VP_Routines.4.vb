@@ -182,6 +182,10 @@ Partial Module mod_VP_Routines
         MainForm.lbl_JB_5.Location = New Point(709, 277)
 
         MainForm.pic_Center_GameType.Location = New Point(437, 296)
+        ' The centre image of an earlier layout is let go first; a GameType outside 1 to 4 leaves it
+        ' empty.
+        If MainForm.pic_Center_GameType.Image IsNot Nothing Then MainForm.pic_Center_GameType.Image.Dispose()
+        MainForm.pic_Center_GameType.Image = Nothing
         Select Case GameType
             Case 1
                 MainForm.pic_Center_GameType.Image = Image.FromFile(strPath & "/Graphics/Center_Logo-Tens.bmp")
