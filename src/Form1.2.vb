@@ -1,6 +1,0 @@
-Imports VB = Microsoft.VisualBasic
-
-Partial Public Class Form1
-    Inherits System.Windows.Forms.Form
-
-End Class
