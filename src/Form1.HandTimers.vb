@@ -122,7 +122,6 @@ Partial Public Class Form1
 
     Private Sub Timer_DealBacks_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_DealBacks.Tick
 
-        Dim FORM_ON As Boolean = True
         ' The timer is stopped first and re-enabled only by cases 1 to 4, so cases 1 to 4 give one
         ' card per interval and case 5 ends the chain.
         Timer_DealBacks.Enabled = False
@@ -135,7 +134,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_1.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -148,7 +147,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_2.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -161,7 +160,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_3.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -174,7 +173,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_4.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -187,7 +186,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_5.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -206,7 +205,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer_DealUpCards_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_DealUpCards.Tick
 
-        Dim FORM_ON As Boolean = True
         Timer_DealUpCards.Enabled = False
 
         Select Case K
@@ -222,7 +220,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_1.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -237,7 +235,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_2.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -252,7 +250,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_3.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -267,7 +265,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_4.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -282,7 +280,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_5.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -309,7 +307,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer_DrawBacks_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_DrawBacks.Tick
 
-        Dim FORM_ON As Boolean = True
         Timer_DrawBacks.Enabled = False
 
         ' After a back is shown, the later If blocks do not match the unchanged L. L = L + 1 then
@@ -322,7 +319,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_1.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -339,7 +336,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_2.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -356,7 +353,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_3.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -373,7 +370,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_4.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -390,7 +387,7 @@ Partial Public Class Form1
                     MainForm.pic_Card_5.Image = CardForm.pic_CustomTemp.Image
                 End If
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "deal-back.wav"
                     PlayWAVfile()
                 End If
@@ -415,7 +412,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timer_DrawCards_Tick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Timer_DrawCards.Tick
 
-        Dim FORM_ON As Boolean = True
         Timer_DrawCards.Enabled = False
         ' Every tick after the first runs at 450 ms, whatever interval this timer started with.
         Timer_DrawCards.Interval = 450
@@ -430,7 +426,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_1.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -449,7 +445,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_2.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -468,7 +464,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_3.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -487,7 +483,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_4.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If
@@ -506,7 +502,7 @@ Partial Public Class Form1
                 CardForm.pic_Card.Image = Nothing
                 MainForm.pic_Card_5.Visible = True
 
-                If Sound = FORM_ON Then
+                If Sound = True Then
                     WAV_FileName = "flip-card.wav"
                     PlayWAVfile()
                 End If

@@ -36,7 +36,7 @@ Partial Public Class Form1
         Else
             ' This tops the bankroll up to exactly 1000, the same as the Play menu's maximum
             ' option. For example, 370 adds 630.
-            AddedToBankroll = CInt(1000) - Bankroll
+            AddedToBankroll = 1000 - Bankroll
             UpdateBankroll()
             Get_Number_of_Bets()
             RefreshScreen()
@@ -53,7 +53,7 @@ Partial Public Class Form1
         ' a new machine to reset.
         If Recap_TotalHandsLost = 0 And Recap_TotalHandsWon = 0 Then
             MsgBox("A new machine is not available until you  " & NL _
-            & "have completed at least 1 hand. ", 48, "Game Alert")
+            & "have completed at least 1 hand. ", MsgBoxStyle.Exclamation, "Game Alert")
         Else
             RefreshScreen()
             Reset_and_Restart()
@@ -65,7 +65,7 @@ Partial Public Class Form1
         ' This menu tests TotalHandsPlayed, while the Scores menu tests won plus lost.
         If Recap_TotalHandsPlayed = 0 Then
             MsgBox("Game Stats are not available until " & NL _
-            & "you have completed 1 hand. ", 48, "Game Alert")
+            & "you have completed 1 hand. ", MsgBoxStyle.Exclamation, "Game Alert")
         Else
             RefreshScreen()
             StatsForm.ShowDialog()
@@ -120,7 +120,7 @@ Partial Public Class Form1
             & "Browser Setup from the menu and follow the instructions so your" & NL _
             & "browser will be able to start as intended. " & NL & "" & NL _
            & "Website Address: http://www.vpgames.example/games-freeware-shareware-vp_registration.html", _
-           48, "Browser Alert")
+           MsgBoxStyle.Exclamation, "Browser Alert")
             ' This repaints the form after the message box closes.
             RefreshScreen()
         End Try
@@ -138,7 +138,7 @@ Partial Public Class Form1
             & "Explorer). Regardless of your browser preference, please select" & NL _
             & "Browser Setup from the menu and follow the instructions so your" & NL _
             & "browser will be able to start as intended. " & NL & "" & NL _
-            & "Website Address: http://www.vpgames.example/", 48, "Browser Alert")
+            & "Website Address: http://www.vpgames.example/", MsgBoxStyle.Exclamation, "Browser Alert")
             RefreshScreen()
         End Try
 
@@ -164,27 +164,26 @@ Partial Public Class Form1
             ' don't do anything
         ElseIf Bankroll = 0 Then
             MsgBox("Please select a Bankroll amount from the Play " & NL _
-             & "menu option before making this selection. ", 48, "Game Alert")
+             & "menu option before making this selection. ", MsgBoxStyle.Exclamation, "Game Alert")
         ElseIf DealStarted = TorF And DealFinished = False Then
             ' don't do anything
         ElseIf AmountBet > Bankroll Then
             MsgBox("The amount of your bet is larger than your Bankroll. " & NL _
              & "You do not have sufficient funds to play this hand" & NL _
-             & "unless you first lower your bet. ", 48, "Game Alert")
+             & "unless you first lower your bet. ", MsgBoxStyle.Exclamation, "Game Alert")
         ElseIf Dealt = TorF Then
             MsgBox("Your cards have already been dealt. Please " & NL _
              & "finish this hand by selecting all of the cards " & NL _
              & "that you want to HOLD and then click on the " & NL _
              & "Draw Cards' button to complete your hand. ", _
-             48, "Game Alert")
+             MsgBoxStyle.Exclamation, "Game Alert")
         ElseIf HandOver = TorF Then ' means ok to proceed with option
             MainForm.pic_Deal_Pulsar.Visible = False
 
             ' The stake is counted in whole units before the bankroll is reduced. For example,
-            ' CreditValue 5 and CreditsBet 3 add 15. CInt rounds any fraction first, so a value of
-            ' 0.4 would count as 0.
+            ' CreditValue 5 and CreditsBet 3 add 15.
             Recap_TotalAmountBet = Recap_TotalAmountBet + _
-            (CInt(CreditValue) * CInt(CreditsBet))
+            (CreditValue * CreditsBet)
             GetCardsReady()
             ' DealStarted is set before the timer is enabled, so the check above already blocks a
             ' second deal when the first tick arrives.
@@ -207,7 +206,7 @@ Partial Public Class Form1
 
         If Dealt = False Then
             MsgBox("To play a new hand, please click " & NL _
-            & "on the Deal Cards' button. ", 48, "Game Alert")
+            & "on the Deal Cards' button. ", MsgBoxStyle.Exclamation, "Game Alert")
         Else
             MainForm.pic_Draw_Pulsar.Visible = False
 
@@ -222,7 +221,7 @@ Partial Public Class Form1
 
         If Recap_TotalHandsLost = 0 And Recap_TotalHandsWon = 0 Then
             MsgBox("A new machine is not available until you  " & NL _
-             & "have completed at least 1 hand. ", 48, "Game Alert")
+             & "have completed at least 1 hand. ", MsgBoxStyle.Exclamation, "Game Alert")
         Else
             RefreshScreen()
             Reset_and_Restart()
@@ -321,7 +320,7 @@ Partial Public Class Form1
         Else
             ' This tops the bankroll up to exactly 1000. For example, 370 adds 630. It never
             ' exceeds the cap, and 1000 or more is refused above.
-            AddedToBankroll = CInt(1000) - Bankroll
+            AddedToBankroll = 1000 - Bankroll
             ' The bet count is fetched after UpdateBankroll, so it is taken with the added amount
             ' already included.
             UpdateBankroll()
@@ -345,17 +344,15 @@ Partial Public Class Form1
 #Region " Code to Handle 'Options' Options "
     Private Sub mnu_Options_Select(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnu_Options.Select
 
-        Dim TorF As Boolean = True
-
         'Card Backs
-        If BacksVisible = TorF Then
+        If BacksVisible = True Then
             mnu_Options_CardBacks.Enabled = True
         Else
             mnu_Options_CardBacks.Enabled = False
         End If
 
         'Sound
-        If Sound = TorF Then
+        If Sound = True Then
             mnu_Options_Sound.Text = "Turn Sound Off"
         Else
             mnu_Options_Sound.Text = "Turn Sound On"
@@ -392,10 +389,10 @@ Partial Public Class Form1
 
                 If UCase(strTemp) = "A" Then
                     MsgBox("Error opening File. Only select files" & NL _
-                    & "that are located on your hard drive. ", 48, "File Error")
+                    & "that are located on your hard drive. ", MsgBoxStyle.Exclamation, "File Error")
                 Else
                     MsgBox("Unacceptable file type or damaged file. " & NL _
-                     & "Please make another selection.", 48, "File Error")
+                     & "Please make another selection.", MsgBoxStyle.Exclamation, "File Error")
                 End If
                 ' Leaving here keeps CustomBackground and strCustomBackground at their previous
                 ' values, so a failed pick never records a path.
@@ -455,10 +452,10 @@ Partial Public Class Form1
 
                 If UCase(strTemp) = "A" Then
                     MsgBox("Error opening File. Only select files" & NL _
-                    & "that are located on your hard drive. ", 48, "File Error")
+                    & "that are located on your hard drive. ", MsgBoxStyle.Exclamation, "File Error")
                 Else
                     MsgBox("Unacceptable file type or damaged file. " & NL _
-                     & "Please make another selection.", 48, "File Error")
+                     & "Please make another selection.", MsgBoxStyle.Exclamation, "File Error")
                 End If
                 Exit Sub
             End Try
@@ -604,25 +601,21 @@ Partial Public Class Form1
     End Sub
     Private Sub mnu_Options_ExitSound_None_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Options_ExitSound_None.Click
 
-        Dim TorF As Boolean = True
-
         ExitSound = 1
         RefreshScreen()
 
         ' The confirmation sound plays only when sound is on.
-        If Sound = TorF Then
+        If Sound = True Then
             WAV_FileName = "ok.wav"
             PlayWAVfile()
         End If
     End Sub
     Private Sub mnu_Options_ExitSound_ThankYou_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Options_ExitSound_ThankYou.Click
 
-        Dim TorF As Boolean = True
-
         ExitSound = 2
         RefreshScreen()
 
-        If Sound = TorF Then
+        If Sound = True Then
             WAV_FileName = "ok.wav"
             PlayWAVfile()
         End If
@@ -638,16 +631,14 @@ Partial Public Class Form1
     End Sub
     Private Sub mnu_Options_Sound_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnu_Options_Sound.Click
 
-        Dim TorF As Boolean = True
-
         ' Turning sound off plays nothing. Only turning it on plays a confirmation.
-        If Sound = TorF Then '<-It's on now and user is turning it off
+        If Sound = True Then '<-It's on now and user is turning it off
             Sound = False
         Else
             Sound = True
             RefreshScreen()
 
-            If Sound = TorF Then
+            If Sound = True Then
                 WAV_FileName = "ok.wav"
                 PlayWAVfile()
             End If
@@ -683,7 +674,7 @@ Partial Public Class Form1
         ' Stats require at least one hand won or lost.
         If Recap_TotalHandsLost = 0 And Recap_TotalHandsWon = 0 Then
             MsgBox("Game Stats are not available until you  " & NL _
-             & "have completed at least 1 hand. ", 48, "Game Alert")
+             & "have completed at least 1 hand. ", MsgBoxStyle.Exclamation, "Game Alert")
         Else
             RefreshScreen()
             StatsForm.ShowDialog()

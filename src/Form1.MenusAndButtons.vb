@@ -392,12 +392,9 @@ Partial Public Class Form1
 
     Private Sub pic_BetOne_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic_BetOne.MouseDown
 
-        Const SOUND_ON As Boolean = True
-
         If e.Button = MouseButtons.Right Then Exit Sub
 
-        ' SOUND_ON is just the constant True, so this also refuses while DealStarted is True.
-        If HandOver = False Or DealStarted = SOUND_ON Then
+        If HandOver = False Or DealStarted = True Then
             Call MsgBox("Sorry... you can not change your " & NL & "bet until this hand is over. ", _
                        MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Game Alert")
             Exit Sub
@@ -433,11 +430,9 @@ Partial Public Class Form1
 
     Private Sub pic_MaxBet_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles pic_MaxBet.MouseDown
 
-        Const SOUND_ON As Boolean = True
-
         If e.Button = MouseButtons.Right Then Exit Sub
 
-        If HandOver = False Or DealStarted = SOUND_ON Then
+        If HandOver = False Or DealStarted = True Then
             Call MsgBox("Sorry... you can not change your " & NL & "bet until this hand is over. ", _
                         MsgBoxStyle.Exclamation + MsgBoxStyle.OkOnly, "Game Alert")
             Exit Sub

@@ -44,17 +44,13 @@ Public Class frm_GameStats
             lbl_GS_NetWinnings.Text = "0"
         Else
             If Recap_TotalAmountWon > Recap_TotalAmountBet Then
-                Dim iPos As Integer
-                iPos = (Recap_TotalAmountWon - Recap_TotalAmountBet)
-                Recap_NetWinnings = iPos
+                Recap_NetWinnings = Recap_TotalAmountWon - Recap_TotalAmountBet
                 lbl_GS_NetWinnings.Text = Format$(Recap_NetWinnings, "$#,###")
                 lbl_GS_NetWinnings.ForeColor = System.Drawing.Color.White
             Else
                 ' A loss is stored as a positive amount and the format adds the minus, so bet 500,
                 ' won 350 shows "-$150" in red.
-                Dim iNeg As Integer
-                iNeg = (Recap_TotalAmountBet - Recap_TotalAmountWon)
-                Recap_NetWinnings = iNeg
+                Recap_NetWinnings = Recap_TotalAmountBet - Recap_TotalAmountWon
                 lbl_GS_NetWinnings.Text = Format$(Recap_NetWinnings, "-$#,###")
                 lbl_GS_NetWinnings.ForeColor = System.Drawing.Color.Red
             End If

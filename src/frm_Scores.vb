@@ -205,13 +205,11 @@ Partial Public Class frm_Scores
     End Sub
 
     Private Sub timer_WAV_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles timer_WAV.Tick
-        Dim Proceed As Boolean = True
         ' Disabling the timer first makes the tick run once, so the fanfare plays at most once per
         ' load.
         timer_WAV.Enabled = False
         If S1 > 0 Then
-            ' Proceed is always True, so this plays only when Sound is on.
-            If Sound = Proceed Then
+            If Sound = True Then
                 WAV_FileName = "fanfare.wav"
                 PlayWAVfile()
             End If

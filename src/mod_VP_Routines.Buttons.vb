@@ -146,60 +146,58 @@ Partial Module mod_VP_Routines
     'Play sound and move up
     Public Sub ButtonsUp()
 
-        Dim True_ As Boolean = True
-
         Select Case Button
             Case "Hold_1"
                 ' The image follows the current hold flag, so the flag must already hold its new
                 ' value when this runs.
-                If Hold_1 = True_ Then
+                If Hold_1 = True Then
                     MainForm.pic_Hold_1.Image = GraphicsForm.pic_Hold_Up_T.Image
                 Else
                     MainForm.pic_Hold_1.Image = GraphicsForm.pic_Hold_Up_F.Image
                 End If
-                If Sound = True_ Then
+                If Sound = True Then
                     ' The file name is passed through the shared WAV_FileName, so it must be set
                     ' before each PlayWAVfile call.
                     WAV_FileName = "button-pop.wav"
                     PlayWAVfile()
                 End If
             Case "Hold_2"
-                If Hold_2 = True_ Then
+                If Hold_2 = True Then
                     MainForm.pic_Hold_2.Image = GraphicsForm.pic_Hold_Up_T.Image
                 Else
                     MainForm.pic_Hold_2.Image = GraphicsForm.pic_Hold_Up_F.Image
                 End If
-                If Sound = True_ Then
+                If Sound = True Then
                     WAV_FileName = "button-pop.wav"
                     PlayWAVfile()
                 End If
             Case "Hold_3"
-                If Hold_3 = True_ Then
+                If Hold_3 = True Then
                     MainForm.pic_Hold_3.Image = GraphicsForm.pic_Hold_Up_T.Image
                 Else
                     MainForm.pic_Hold_3.Image = GraphicsForm.pic_Hold_Up_F.Image
                 End If
-                If Sound = True_ Then
+                If Sound = True Then
                     WAV_FileName = "button-pop.wav"
                     PlayWAVfile()
                 End If
             Case "Hold_4"
-                If Hold_4 = True_ Then
+                If Hold_4 = True Then
                     MainForm.pic_Hold_4.Image = GraphicsForm.pic_Hold_Up_T.Image
                 Else
                     MainForm.pic_Hold_4.Image = GraphicsForm.pic_Hold_Up_F.Image
                 End If
-                If Sound = True_ Then
+                If Sound = True Then
                     WAV_FileName = "button-pop.wav"
                     PlayWAVfile()
                 End If
             Case "Hold_5"
-                If Hold_5 = True_ Then
+                If Hold_5 = True Then
                     MainForm.pic_Hold_5.Image = GraphicsForm.pic_Hold_Up_T.Image
                 Else
                     MainForm.pic_Hold_5.Image = GraphicsForm.pic_Hold_Up_F.Image
                 End If
-                If Sound = True_ Then
+                If Sound = True Then
                     WAV_FileName = "button-pop.wav"
                     PlayWAVfile()
                 End If
@@ -208,14 +206,14 @@ Partial Module mod_VP_Routines
                 ' The button image is restored before the deal runs, and the sound plays only
                 ' after Deal_Cards returns.
                 Deal_Cards()
-                If Sound = True_ Then
+                If Sound = True Then
                     WAV_FileName = "deal-draw.wav"
                     PlayWAVfile()
                 End If
             Case "DrawCards"
                 MainForm.pic_DrawCards.Image = GraphicsForm.pic_DrawCards_Up.Image
                 Draw_Cards()
-                If Sound = True_ Then
+                If Sound = True Then
                     WAV_FileName = "deal-draw.wav"
                     PlayWAVfile()
                 End If
@@ -230,7 +228,7 @@ Partial Module mod_VP_Routines
                 MainForm.pic_CV_Left.Image = GraphicsForm.pic_CV_Left_Up.Image
                 ' The credit value sound needs both NoSound off and Sound on.
                 If Not NoSound Then
-                    If Sound = True_ Then
+                    If Sound = True Then
                         WAV_FileName = "credit-value.wav"
                         PlayWAVfile()
                     End If
@@ -238,7 +236,7 @@ Partial Module mod_VP_Routines
             Case "CV_Right"
                 MainForm.pic_CV_Right.Image = GraphicsForm.pic_CV_Right_Up.Image
                 If Not NoSound Then
-                    If Sound = True_ Then
+                    If Sound = True Then
                         WAV_FileName = "credit-value.wav"
                         PlayWAVfile()
                     End If

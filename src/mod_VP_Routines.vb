@@ -50,8 +50,6 @@ Partial Module mod_VP_Routines
         '=================================================
         ' Is called whenever a new game type is selected.
         '=================================================
-        Dim NewGame As Boolean
-        NewGame = True
         ' Every amount, flag and hand counter goes back to a fresh machine state. AmountBet,
         ' CreditsBet and CreditValue start at 1, matching the "$1.00" labels set below.
         AddedToBankroll = 0
@@ -145,11 +143,10 @@ Partial Module mod_VP_Routines
             MainForm.pic_Card_3.Image = CardForm.pic_Temp.Image
             MainForm.pic_Card_4.Image = CardForm.pic_Temp.Image
             MainForm.pic_Card_5.Image = CardForm.pic_Temp.Image
-            ' NewGame is always True here, so these tests pass only when Sound, and then
-            ' NewGameType, are True. With sound off, the card backs still change but nothing
-            ' plays.
-            If Sound = NewGame Then
-                If NewGameType = NewGame Then
+            ' These tests pass only when Sound, and then NewGameType, are True. With sound off,
+            ' the card backs still change but nothing plays.
+            If Sound = True Then
+                If NewGameType = True Then
                     WAV_FileName = "new-game-type.wav"
                     PlayWAVfile()
                     ' Clearing the flag means the next reset without a type change plays the
@@ -166,8 +163,8 @@ Partial Module mod_VP_Routines
             MainForm.pic_Card_3.Image = CardForm.pic_CustomTemp.Image
             MainForm.pic_Card_4.Image = CardForm.pic_CustomTemp.Image
             MainForm.pic_Card_5.Image = CardForm.pic_CustomTemp.Image
-            If Sound = NewGame Then
-                If NewGameType = NewGame Then
+            If Sound = True Then
+                If NewGameType = True Then
                     WAV_FileName = "new-game-type.wav"
                     PlayWAVfile()
                     NewGameType = False
